@@ -708,7 +708,7 @@ Public Class NoveltyDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddtblOrderRow(ByVal parenttblCustomerRowByFK_tblOrder_tblCustomer As tblCustomerRow, ByVal OrderDate As Date, ByVal Amount As Decimal) As tblOrderRow
             Dim rowtblOrderRow As tblOrderRow = CType(Me.NewRow,tblOrderRow)
-            rowtblOrderRow.ItemArray = New Object() {Nothing, parenttblCustomerRowByFK_tblOrder_tblCustomer(0), OrderDate, Amount}
+            rowtblOrderRow.ItemArray = New Object() {Nothing, If(parenttblCustomerRowByFK_tblOrder_tblCustomer Is Nothing, Nothing, parenttblCustomerRowByFK_tblOrder_tblCustomer(0)), OrderDate, Amount}
             Me.Rows.Add(rowtblOrderRow)
             Return rowtblOrderRow
         End Function

@@ -47,6 +47,7 @@ Public Class NoveltyDataSetTests
         order.Amount = 3D
         Assert.False(order.IsAmountNull())
         Assert.Same(order, orders.FindByID(order.ID))
+        Assert.True(orders.AddtblOrderRow(Nothing, #3/10/2026#, 7D).IsCustomerIDNull())
     End Sub
 
 End Class
