@@ -30,8 +30,7 @@ Public Class CachedCrystalReport1
 #Region "ICachedReport Implementation"
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' Always Nothing, so no request-specific cache key is supplied.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>
